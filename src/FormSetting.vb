@@ -2,7 +2,7 @@ Public Class FormSetting
 
     Private Sub TBALANCE_Scroll(sender As Object, e As EventArgs) Handles TBALANCE.Scroll
         Try
-            ' Slider spans 0 to 100, so balance moves only from centre to right.
+            ' Slider spans -100 (left) to 100 (right), as the balance does.
             PlayeriNaVB.AxWindowsMediaPlayer1.settings.balance = TBALANCE.Value
         Catch ex As Exception
 
@@ -11,8 +11,11 @@ Public Class FormSetting
 
     Private Sub CRESET_CheckedChanged(sender As Object, e As EventArgs) Handles CRESET.CheckedChanged
         Try
-            ' Unticking also recentres; the slider keeps its position.
-            PlayeriNaVB.AxWindowsMediaPlayer1.settings.balance = 0
+            ' Ticking recentres the balance and the slider; unticking leaves both.
+            If CRESET.Checked Then
+                TBALANCE.Value = 0
+                PlayeriNaVB.AxWindowsMediaPlayer1.settings.balance = 0
+            End If
         Catch ex As Exception
 
         End Try

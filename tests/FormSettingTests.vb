@@ -18,17 +18,16 @@ Public Class FormSettingTests
     Public Sub SliderSetsThePlayersBalance()
         MoveSlider(35)
         Assert.Equal(35, main.AxWindowsMediaPlayer1.settings.balance)
+
+        MoveSlider(settings.TBALANCE.Minimum)
+        Assert.Equal(-100, main.AxWindowsMediaPlayer1.settings.balance)
     End Sub
 
     <Fact>
-    Public Sub TickingAndUntickingResetPutTheBalanceBackToZero()
+    Public Sub TickingResetPutsTheBalanceAndTheSliderBackToTheCentre()
         MoveSlider(35)
         settings.CRESET.Checked = True
         Assert.Equal(0, main.AxWindowsMediaPlayer1.settings.balance)
-
-        MoveSlider(35)
-        settings.CRESET.Checked = False
-        Assert.Equal(0, main.AxWindowsMediaPlayer1.settings.balance)
-        Assert.Equal(35, settings.TBALANCE.Value)
+        Assert.Equal(0, settings.TBALANCE.Value)
     End Sub
 End Class
